@@ -2,8 +2,8 @@
 
 Public Class FormTests
 
-    ' Clicks one of the shown default Form1's buttons; while the modal windows that the click
-    ' opens run, a timer hands each new one to answer. Form1 is closed after.
+    ' Shows the default Form1 and clicks one of its buttons; while the modal windows that the
+    ' click opens run, a timer hands each new one to answer.
     Private Shared Sub Click(ByVal button As Func(Of Anti_Virii.Form1, Button), ByVal answer As Action(Of Form))
         Dim main As Anti_Virii.Form1 = Forms.Form1
         Dim answered As New List(Of Form)

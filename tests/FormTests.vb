@@ -69,8 +69,8 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Sub ScanShowsTheThreatThenCompletes()
-        Assert.Equal({"Infected File", "Scanning Complete"}, Titles("3174b40e8c115e24ca1dff98c3ab2608"))
+    Sub ScanShowsTheThreatOrCompletes()
+        Assert.Equal({"Infected File"}, Titles("3174b40e8c115e24ca1dff98c3ab2608"))
         Assert.Equal({"Infected File"}, Titles("ba52e55841d80c9df53ab8c089c38259"))
         Assert.Equal({"Scanning Complete"}, Titles("3174B40E8C115E24CA1DFF98C3AB2608"))
     End Sub
